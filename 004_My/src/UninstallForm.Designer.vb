@@ -68,7 +68,7 @@ Partial Class UninstallForm
         Me.ActionButton.Name = "Button2"
         Me.ActionButton.Size = New System.Drawing.Size(351, 23)
         Me.ActionButton.TabIndex = 4
-        Me.ActionButton.Text = "Cancel"
+        Me.ActionButton.Text = "Start Uninstall"
         Me.ActionButton.UseVisualStyleBackColor = True
         '
         'CloseButton
@@ -77,7 +77,7 @@ Partial Class UninstallForm
         Me.CloseButton.Name = "Button3"
         Me.CloseButton.Size = New System.Drawing.Size(348, 45)
         Me.CloseButton.TabIndex = 5
-        Me.CloseButton.Text = "Start Uninstall"
+        Me.CloseButton.Text = "Cancel"
         Me.CloseButton.UseVisualStyleBackColor = True
         '
         'DescriptionLabel

@@ -31,6 +31,19 @@ Public Class UninstallForm
 
     End Sub
 
+    ''' <summary>
+    ''' Runs Uninstall on a worker thread and starts the timer, which shows its status and progress.
+    ''' </summary>
+    Private Sub ActionButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim worker As New System.Threading.Thread(AddressOf State.Uninstall)
+
+        worker.Start()
+
+        UpdateTimer.Start()
+
+    End Sub
+
     Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
 
         Me.Close()

@@ -54,7 +54,7 @@ Public Class UninstallState
 
             ' ConnectionString can only be changed while the connection is closed.
             myConnection.Close()
-            myConnection.ConnectionString = "data source=dbhost.example\SQLEXPRESS;initial catalog=master;integrated security=True"
+            myConnection.ConnectionString = My.Settings.LoginConnectionString
 
             Const strTransactSQL2 As String = "drop login TSIProgress;"
 

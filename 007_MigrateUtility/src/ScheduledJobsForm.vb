@@ -90,4 +90,33 @@ Public Class ScheduledJobsForm
         PathTextBox.Text = ""                                                                   'Clear path data if user selects a new task
     End Sub
 
+    ''' <summary>
+    ''' Run Now: migrates the selected job's archive folders from its archive location to the path
+    ''' chosen above (or the stored one when none was chosen), on a thread of its own.
+    ''' </summary>
+    Private Sub BrowseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If JobList.SelectedItem IsNot Nothing Then
+            Dim row As Data.DataRow = Me.JobsDataSet.JOBS_SCHEDULED.Rows.Find(JobList.SelectedItem)
+
+            Status = New FileMoveJob
+            Status.Database = Me
+            Status.JobId = JobList.SelectedItem
+            Status.SourcePaths = row(Messages.SourcePathsColumn).ToString.Split(";"c)
+            Status.TargetPaths = row(Messages.TargetPathsColumn).ToString.Split(";"c)
+            Status.Action = row(Messages.ActionColumn)
+            Status.BackupFolder = row(Messages.BackupFolderColumn)
+            Status.SearchText = row(Messages.ReplaceTextColumn)
+            If PathTextBox.Text.Equals("") Then Status.ReplaceText = row(Messages.ReplaceTextColumn) Else Status.ReplaceText = PathTextBox.Text
+            Status.Status = Messages.StatusRunning
+            Dim jobThread As New Threading.Thread(AddressOf Status.Run)
+            jobThread.Start()
+        End If
+
+    End Sub
+
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
+
 End Class
