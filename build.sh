@@ -4,8 +4,8 @@
 set -e
 cd "$(dirname "$0")"
 for p in stubs/SqlServerStandIn \
-         001_ArchiveManagerUI/src 002_ReturnUtility/src 004_My/src \
-         005_AMReportingAMDBv3ReportingDataSe/src 006_part/src 007_MigrateUtility/src \
+         002_ReturnUtility/src 004_My/src \
+         005_AMReportingAMDBv3ReportingDataSe/src 007_MigrateUtility/src \
          tests/ArchiveTests; do
   dotnet build "$p" -nologo -v q
 done

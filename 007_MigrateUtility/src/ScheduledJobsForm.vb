@@ -108,7 +108,6 @@ Public Class ScheduledJobsForm
             Status.BackupFolder = row(Messages.BackupFolderColumn)
             Status.SearchText = row(Messages.ReplaceTextColumn)
             If PathTextBox.Text.Equals("") Then Status.ReplaceText = row(Messages.ReplaceTextColumn) Else Status.ReplaceText = PathTextBox.Text
-            Status.Status = Messages.StatusRunning
             Dim jobThread As New Threading.Thread(AddressOf Status.Run)
             jobThread.Start()
         End If

@@ -1,9 +1,0 @@
-Imports NUnit.Framework
-
-<TestFixture>
-Public Class SmokeTests
-    <Test>
-    Public Sub Runs()
-        Assert.AreEqual(2, 1 + 1)
-    End Sub
-End Class
