@@ -8,7 +8,6 @@ Imports AM_Reporting.AMDBv3ReportingDataSetTableAdapters
 <TestFixture>
 Public Class PartsTests
     Const Database As String = "Data Source=127.0.0.1,1433;Initial Catalog=AMDBv3;User ID=sa;Password=sa"
-    Const Master As String = "Data Source=127.0.0.1,1433;Initial Catalog=master;User ID=sa;Password=sa"
 
     Shared Function TempFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -22,14 +21,6 @@ Public Class PartsTests
         adapter.Insert(name, sources, destinations, location, 0, 0, 1, True, migrateType, False, 0, "Archive", 0, Date.Now,
                        Nothing, Nothing, Nothing, Nothing, False, Nothing, 0, False, False, 0, Nothing)
     End Sub
-
-    Shared Function Scalar(connection As String, sql As String, name As String, value As Object) As Object
-        Using conn As New SqlConnection(connection), command As New SqlCommand(sql, conn)
-            command.Parameters.AddWithValue(name, value)
-            conn.Open()
-            Return command.ExecuteScalar()
-        End Using
-    End Function
 
     <Test>
     Public Sub ReturnUtilityBringsArchivedFilesBackToTheirSourceFolder()
