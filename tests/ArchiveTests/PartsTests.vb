@@ -8,6 +8,7 @@ Imports AM_Reporting.AMDBv3ReportingDataSetTableAdapters
 <TestFixture>
 Public Class PartsTests
     Const Database As String = "Data Source=127.0.0.1,1433;Initial Catalog=AMDBv3;User ID=sa;Password=sa"
+    Const Master As String = "Data Source=127.0.0.1,1433;Initial Catalog=master;User ID=sa;Password=sa"
 
     Shared Function TempFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -59,6 +60,72 @@ Public Class PartsTests
         Dim found = files.Select("_FILENAME = '" & name & "'")
         Assert.AreEqual(1, found.Length)
         Assert.AreEqual(1234L, CLng(found(0)("_SIZE")))
+    End Sub
+
+    ' The form's controls are Friend: reach them as the form's own handlers do.
+    Shared Function Part(form As Object, name As String) As Object
+        Return form.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
+    End Function
+
+    <Test>
+    Public Sub MigrateUtilityMovesTheArchivedFilesAndUpdatesTheJob()
+        Dim install = TempFolder(), live = TempFolder(), oldArchive = TempFolder(), newArchive = TempFolder()
+        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "INSTLOC", install)
+        Dim archived = Path.Combine(oldArchive, "job")
+        Directory.CreateDirectory(archived)
+        File.WriteAllText(Path.Combine(archived, "a.txt"), "a")
+        Dim job = "MigrateJob" & Path.GetFileName(live)
+        AddJob(job, live, archived, oldArchive, 1)
+
+        Dim form As New MigrateUtility.ScheduledJobsForm
+        form.Show()
+        CType(Part(form, "JobList"), Windows.Forms.ListBox).SelectedItem = job
+        CType(Part(form, "PathTextBox"), Windows.Forms.TextBox).Text = newArchive
+        CType(Part(form, "BrowseButton"), Windows.Forms.Button).PerformClick()
+        ' The job ends with a message box on its own thread: close it once it shows.
+        Dim until = Date.Now.AddSeconds(30)
+        While form.Status.Status <> "Finished" AndAlso Date.Now < until
+            Windows.Forms.Application.DoEvents()
+            For Each box As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                If box IsNot form AndAlso box.IsHandleCreated Then box.BeginInvoke(New Action(AddressOf box.Close))
+            Next
+            Threading.Thread.Sleep(200)
+        End While
+        form.Close()
+
+        Assert.AreEqual("Finished", form.Status.Status)
+        Dim moved = Path.Combine(newArchive, "job")
+        Assert.IsTrue(File.Exists(Path.Combine(moved, "a.txt")))
+        Assert.IsFalse(Directory.Exists(archived))
+        Dim data As New ReturnUtility.AMDBv3DataSet
+        Using adapter As New SqlDataAdapter("SELECT * FROM JOBS_SCHEDULED WHERE Job_Name = @Job_Name", Database)
+            adapter.SelectCommand.Parameters.AddWithValue("@Job_Name", job)
+            adapter.Fill(data.JOBS_SCHEDULED)
+        End Using
+        Assert.AreEqual(moved, data.JOBS_SCHEDULED.FindByJob_Name(job).Job_Destinations)
+        Assert.AreEqual(newArchive, data.JOBS_SCHEDULED.FindByJob_Name(job).Job_ArchiveLocation)
+    End Sub
+
+    <Test>
+    Public Sub UninstallerDropsTheProgressDatabase()
+        Using connection As New SqlConnection(Master)
+            connection.Open()
+            Call New SqlCommand("DROP DATABASE IF EXISTS TSIProgress", connection).ExecuteNonQuery()
+            Call New SqlCommand("CREATE DATABASE TSIProgress", connection).ExecuteNonQuery()
+        End Using
+        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TSI\DatabaseSettings", "MasterConnectionString", Master)
+        Dim settings = Type.GetType("My.MySettings, Uninstaller").GetProperty("Default").GetValue(Nothing)
+        CType(settings, Configuration.ApplicationSettingsBase)("LoginConnectionString") = Master
+
+        Dim state As New UninstallState
+        state.Uninstall()
+
+        Assert.AreEqual("DONE", state.StatusText)
+        Assert.AreEqual(9, state.Progress)
+        Using connection As New SqlConnection(Master)
+            connection.Open()
+            Assert.IsInstanceOf(Of DBNull)(New SqlCommand("SELECT DB_ID('TSIProgress')", connection).ExecuteScalar())
+        End Using
     End Sub
 
 End Class
