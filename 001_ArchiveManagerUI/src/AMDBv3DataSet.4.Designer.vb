@@ -562,8 +562,6 @@ Partial Public Class AMDBv3DataSet
         
         Private jobNameColumn As Global.System.Data.DataColumn
         
-        Private pathDataColumn As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -620,7 +618,7 @@ Partial Public Class AMDBv3DataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property PathColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.pathDataColumn
+                Return Me._pathColumn
             End Get
         End Property
         

@@ -117,11 +117,18 @@ Public Class PartsTests
         Dim settings = Type.GetType("My.MySettings, Uninstaller").GetProperty("Default").GetValue(Nothing)
         CType(settings, Configuration.ApplicationSettingsBase)("LoginConnectionString") = Master
 
-        Dim state As New UninstallState
-        state.Uninstall()
+        Dim form As New UninstallForm
+        form.Show()
+        CType(Part(form, "ActionButton"), Windows.Forms.Button).PerformClick()
+        Dim until = Date.Now.AddSeconds(30)
+        While Not form.IsDisposed AndAlso Date.Now < until
+            Windows.Forms.Application.DoEvents()
+            Threading.Thread.Sleep(100)
+        End While
 
-        Assert.AreEqual("DONE", state.StatusText)
-        Assert.AreEqual(9, state.Progress)
+        Assert.IsTrue(form.IsDisposed, "the form closes itself at the end")
+        Assert.AreEqual("DONE", form.State.StatusText)
+        Assert.AreEqual(9, form.State.Progress)
         Using connection As New SqlConnection(Master)
             connection.Open()
             Assert.IsInstanceOf(Of DBNull)(New SqlCommand("SELECT DB_ID('TSIProgress')", connection).ExecuteScalar())
