@@ -562,6 +562,8 @@ Partial Public Class AMDBv3DataSet
         
         Private jobNameColumn As Global.System.Data.DataColumn
         
+        Private pathDataColumn As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -618,7 +620,7 @@ Partial Public Class AMDBv3DataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property PathColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._pathColumn
+                Return Me.pathDataColumn
             End Get
         End Property
         

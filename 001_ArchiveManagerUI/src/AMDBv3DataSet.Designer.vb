@@ -453,22 +453,6 @@ Partial Public Class AMDBv3DataSet
         Return type
     End Function
     
-    Public Delegate Sub EXTENSIONSRowChangeEventHandler(ByVal sender As Object, ByVal e As EXTENSIONSRowChangeEvent)
-    
-    Public Delegate Sub JOBEXTINSTRowChangeEventHandler(ByVal sender As Object, ByVal e As JOBEXTINSTRowChangeEvent)
-    
-    Public Delegate Sub TASKS_POSTJOBRowChangeEventHandler(ByVal sender As Object, ByVal e As TASKS_POSTJOBRowChangeEvent)
-    
-    Public Delegate Sub TASKS_PREJOBRowChangeEventHandler(ByVal sender As Object, ByVal e As TASKS_PREJOBRowChangeEvent)
-    
-    Public Delegate Sub SETTINGSRowChangeEventHandler(ByVal sender As Object, ByVal e As SETTINGSRowChangeEvent)
-    
-    Public Delegate Sub EXCLUSIONSRowChangeEventHandler(ByVal sender As Object, ByVal e As EXCLUSIONSRowChangeEvent)
-    
-    Public Delegate Sub JOBS_RUNNINGRowChangeEventHandler(ByVal sender As Object, ByVal e As JOBS_RUNNINGRowChangeEvent)
-    
-    Public Delegate Sub JOBS_SCHEDULEDRowChangeEventHandler(ByVal sender As Object, ByVal e As JOBS_SCHEDULEDRowChangeEvent)
-    
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Public Class EXTENSIONSRowChangeEvent
         Inherits Global.System.EventArgs
@@ -715,6 +699,10 @@ Partial Public Class AMDBv3DataSet
     Partial Public Class EXTENSIONSDataTable
         Inherits Global.System.Data.TypedTableBase(Of EXTENSIONSRow)
         
+        Private _extensionColumn As Global.System.Data.DataColumn
+        
+        Private _includeColumn As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -750,14 +738,14 @@ Partial Public Class AMDBv3DataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property ExtensionColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnExtension
+                Return Me._extensionColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property IncludeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnInclude
+                Return Me._includeColumn
             End Get
         End Property
         

@@ -18,7 +18,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Archive_Manager_UI.My.Forms.JobManagerForm
+            Me.MainForm = Global.JobManagerForm
         End Sub
     End Class
 End Namespace
