@@ -23,6 +23,16 @@ Public Class PartsTests
                        Nothing, Nothing, Nothing, Nothing, False, Nothing, 0, False, False, 0, Nothing)
     End Sub
 
+    ' Reads the job back through the return utility's typed data set.
+    Shared Function ReadJob(job As String) As ReturnUtility.AMDBv3DataSet.JOBS_SCHEDULEDRow
+        Dim data As New ReturnUtility.AMDBv3DataSet
+        Using adapter As New SqlDataAdapter("SELECT * FROM JOBS_SCHEDULED WHERE Job_Name = @Job_Name", Database)
+            adapter.SelectCommand.Parameters.AddWithValue("@Job_Name", job)
+            adapter.Fill(data.JOBS_SCHEDULED)
+        End Using
+        Return data.JOBS_SCHEDULED.FindByJob_Name(job)
+    End Function
+
     <Test>
     Public Sub ReturnUtilityBringsArchivedFilesBackToTheirSourceFolder()
         Dim install = TempFolder(), live = TempFolder(), archive = TempFolder()
@@ -41,12 +51,7 @@ Public Class PartsTests
     Public Sub JobWrittenThroughOneAdapterIsReadThroughAnother()
         Dim job = "AdapterJob" & Path.GetRandomFileName()
         AddJob(job, "\\src", "\\dst", "\\loc", 1)
-        Dim data As New ReturnUtility.AMDBv3DataSet
-        Using adapter As New SqlDataAdapter("SELECT * FROM JOBS_SCHEDULED WHERE Job_Name = @Job_Name", Database)
-            adapter.SelectCommand.Parameters.AddWithValue("@Job_Name", job)
-            adapter.Fill(data.JOBS_SCHEDULED)
-        End Using
-        Dim row = data.JOBS_SCHEDULED.FindByJob_Name(job)
+        Dim row = ReadJob(job)
         Assert.AreEqual("\\dst", row.Job_Destinations)
         Assert.AreEqual(1, row.Control_MigrateType)
     End Sub
@@ -97,13 +102,9 @@ Public Class PartsTests
         Dim moved = Path.Combine(newArchive, "job")
         Assert.IsTrue(File.Exists(Path.Combine(moved, "a.txt")))
         Assert.IsFalse(Directory.Exists(archived))
-        Dim data As New ReturnUtility.AMDBv3DataSet
-        Using adapter As New SqlDataAdapter("SELECT * FROM JOBS_SCHEDULED WHERE Job_Name = @Job_Name", Database)
-            adapter.SelectCommand.Parameters.AddWithValue("@Job_Name", job)
-            adapter.Fill(data.JOBS_SCHEDULED)
-        End Using
-        Assert.AreEqual(moved, data.JOBS_SCHEDULED.FindByJob_Name(job).Job_Destinations)
-        Assert.AreEqual(newArchive, data.JOBS_SCHEDULED.FindByJob_Name(job).Job_ArchiveLocation)
+        Dim row = ReadJob(job)
+        Assert.AreEqual(moved, row.Job_Destinations)
+        Assert.AreEqual(newArchive, row.Job_ArchiveLocation)
     End Sub
 
     <Test>
