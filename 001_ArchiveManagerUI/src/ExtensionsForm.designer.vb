@@ -38,7 +38,7 @@ Partial Class ExtensionsForm
         Me.RemoveButton.Name = "Button1"
         Me.RemoveButton.Size = New System.Drawing.Size(135, 23)
         Me.RemoveButton.TabIndex = 1
-        Me.RemoveButton.Text = "Change extension trigger"
+        Me.RemoveButton.Text = "Remove"
         Me.RemoveButton.UseVisualStyleBackColor = True
         '
         'AddButton
@@ -47,7 +47,7 @@ Partial Class ExtensionsForm
         Me.AddButton.Name = "Button2"
         Me.AddButton.Size = New System.Drawing.Size(75, 23)
         Me.AddButton.TabIndex = 2
-        Me.AddButton.Text = "Revert"
+        Me.AddButton.Text = "Add"
         Me.AddButton.UseVisualStyleBackColor = True
         '
         'InputTextBox
@@ -63,7 +63,7 @@ Partial Class ExtensionsForm
         Me.SaveButton.Name = "btnR"
         Me.SaveButton.Size = New System.Drawing.Size(75, 23)
         Me.SaveButton.TabIndex = 4
-        Me.SaveButton.Text = "Remove"
+        Me.SaveButton.Text = "Save"
         Me.SaveButton.UseVisualStyleBackColor = True
         '
         'CloseButton
@@ -72,7 +72,7 @@ Partial Class ExtensionsForm
         Me.CloseButton.Name = "btnA"
         Me.CloseButton.Size = New System.Drawing.Size(75, 23)
         Me.CloseButton.TabIndex = 5
-        Me.CloseButton.Text = "Add"
+        Me.CloseButton.Text = "Close"
         Me.CloseButton.UseVisualStyleBackColor = True
         '
         'NewItemCheckBox
