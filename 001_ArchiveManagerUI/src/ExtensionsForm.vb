@@ -58,7 +58,7 @@ Public Class ExtensionsForm
         For ii As Integer = 0 To ExtensionsList.Items.Count - 1 Step 1
             Dim newEXTRow As DataRow = Data.JobsDataSet.EXTENSIONS.NewRow
             newEXTRow.Item("extension") = ExtensionsList.Items.Item(ii).ToString
-            newEXTRow.Item("enabled") = ExtensionsList.GetItemCheckState(ii)
+            newEXTRow.Item("enabled") = ExtensionsList.GetItemChecked(ii)
             Data.JobsDataSet.EXTENSIONS.Rows.Add(newEXTRow)
             newEXTRow.EndEdit()
         Next
