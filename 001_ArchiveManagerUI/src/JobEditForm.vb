@@ -22,11 +22,11 @@ Public Class JobEditForm
         Dim row As DataRow = Data.JobsDataSet.JOBS_SCHEDULED.Rows.Find(JobKey)
         Text = Decryptor.ᤔ & row(Decryptor.ᤖ)
 
-        ' Items are stored as one ";"-joined string. An empty value splits into a single empty
-        ' entry.
+        ' Items are stored as one ";"-joined string. Empty entries, as from an empty value, are
+        ' skipped.
         Dim items As String() = row(Decryptor.ᤀ).ToString.Split(";"c)
         For Each item As String In items
-            ItemsList.Items.Add(item)
+            If item <> "" Then ItemsList.Items.Add(item)
         Next
 
 
@@ -75,7 +75,7 @@ Public Class JobEditForm
             MonthDayList.SelectedIndex = 0
         ElseIf row(Decryptor.om) = 1 Then
             WeeklyRadio.Checked = True
-            Dim days As String() = row(Decryptor.ᥚ).ToString.Split(";"c)
+            Dim days As String() = row(Decryptor.ᥚ).ToString.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
             Dim dayIndex As Integer = 0
             ' Day numbers run from 0 for Sunday to 6 for Saturday. Unknown values are ignored.
             Do Until dayIndex = days.Count
