@@ -65,7 +65,7 @@ Public Class JobManagerForm
 
     Private Sub RefreshTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         ' The index is captured before Fill. With ClearBeforeFill the tables are emptied and
-        ' reloaded, which resets the grid selection. It is restored at the end and must still be
+        ' reloaded, which resets the grid selection. It is restored at the end when it is still
         ' below Rows.Count.
         Dim selectedrow As Integer = 0
         If Me.JobsGrid.SelectedRows.Count <> 0 Then
@@ -129,7 +129,7 @@ Public Class JobManagerForm
 
                     i = i + 1
                 End While
-                row.Cells(CW_Var.column_RunAt).Value = CW_Var.column_RunAt_run_at & Date.Parse(tmp_row(CW_Var.db_a_jobs_schedule_j)).TimeOfDay.ToString & CW_Var.column_RunAt_run_at_2 & days
+                row.Cells(CW_Var.column_RunAt).Value = CW_Var.column_RunAt_run_at & Date.Parse(tmp_row(CW_Var.db_a_jobs_schedule_k)).TimeOfDay.ToString & CW_Var.column_RunAt_run_at_2 & days
 
             ElseIf tmp_row(CW_Var.db_a_jobs_schedule_h) = 2 Then
                 'MONTHLY
@@ -164,7 +164,7 @@ Public Class JobManagerForm
             End If
         Next
 
-        If Me.JobsGrid.SelectedRows.Count <> 0 Then
+        If Me.JobsGrid.SelectedRows.Count <> 0 AndAlso selectedrow < Me.JobsGrid.Rows.Count Then
             Me.JobsGrid.Rows(selectedrow).Selected = True
         End If
     End Sub
