@@ -126,6 +126,7 @@ Public Class JobScheduleForm
     End Sub
 
     Private Sub FilesBackButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilesBackButton.Click
+        Me.FilesTab.Hide()
         Me.RecipientsTab.Show()
     End Sub
 
