@@ -53,7 +53,7 @@ Public Class JobTaskForm
             ' row is added only when the grid is empty or every row matches.
             If TypeListBox.SelectedItem = Decryptor.PreJobType Then
                 For Each preGridRow In PreJobGrid.Rows
-                    If preGridRow.Cells(Decryptor.PreJobMatchCell).Value = JobsListBox.SelectedValue Then
+                    If preGridRow.Cells(Decryptor.PreJobMatchCell).Value = JobsListBox.SelectedItem Then
                         MessageBox.Show(Decryptor.PreJobMatchMessage, Decryptor.PreJobMatchCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Else
                         rejected = True
@@ -66,7 +66,7 @@ Public Class JobTaskForm
                 End If
             ElseIf TypeListBox.SelectedItem = Decryptor.PostJobType Then
                 For Each postGridRow In PostJobGrid.Rows
-                    If postGridRow.Cells(Decryptor.PostJobMatchCell).Value = JobsListBox.SelectedValue Then
+                    If postGridRow.Cells(Decryptor.PostJobMatchCell).Value = JobsListBox.SelectedItem Then
                         MessageBox.Show(Decryptor.PostJobMatchMessage, Decryptor.PostJobMatchCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Else
                         rejected = True
