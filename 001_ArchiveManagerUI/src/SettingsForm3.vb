@@ -59,7 +59,7 @@ Public Class SettingsForm3
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         ' Each setting is sent to the database by its own Update call, so if a later call throws,
         ' the values already written stay saved.
-        Dim row = Data.JobsDataSet.SETTINGS.Rows.Find("MAX_PIC_COUNTER")
+        Dim row = Data.JobsDataSet.SETTINGS.Rows.Find("ATTACHED_DOCS")
         row("VALUE") = ServerTextBox.Text
         row.EndEdit()
         Data.SettingsAdapter.Update(Data.JobsDataSet.SETTINGS)
@@ -77,13 +77,13 @@ Public Class SettingsForm3
         Data.SettingsAdapter.Update(Data.JobsDataSet.SETTINGS)
         Data.JobsDataSet.SETTINGS.AcceptChanges()
 
-        row = Data.JobsDataSet.SETTINGS.Rows.Find("MATURITY_MONTHS")
+        row = Data.JobsDataSet.SETTINGS.Rows.Find("MAX_PIC_COUNTER")
         row("VALUE") = PasswordTextBox.Text
         row.EndEdit()
         Data.SettingsAdapter.Update(Data.JobsDataSet.SETTINGS)
         Data.JobsDataSet.SETTINGS.AcceptChanges()
 
-        row = Data.JobsDataSet.SETTINGS.Rows.Find("MAX_SEARCH_RESULT")
+        row = Data.JobsDataSet.SETTINGS.Rows.Find("MATURITY_MONTHS")
         row("VALUE") = DatabaseTextBox.Text
         row.EndEdit()
         Data.SettingsAdapter.Update(Data.JobsDataSet.SETTINGS)
