@@ -28,7 +28,7 @@ Public Class DirectorySynchronizer
     Public Sub Run()
         ' The registry value supplies the log directory, and the default path applies when the
         ' value is missing.
-        LogDirectory = CStr(My.Computer.Registry.GetValue(Messages.RootRegistryKey, Messages.RootRegistryValue, Messages.DefaultRootPath))
+        LogDirectory = CStr(If(My.Computer.Registry.GetValue(Messages.RootRegistryKey, Messages.RootRegistryValue, Messages.DefaultRootPath), Messages.DefaultRootPath))
         LogFilePath = LogDirectory + Messages.LogFileRelativePath
 
         Status = Messages.RunningStatus
@@ -320,7 +320,7 @@ Public Class DirectorySynchronizer
                                         File.SetAttributes(削除ファイル, FileAttributes.Normal)
                                         My.Computer.FileSystem.DeleteFile(削除ファイル)
                                     Catch ex As Exception
-                                        Logger書込(Messages.Mode2MarkerDeleteError + 元ファイル)
+                                        Logger書込(Messages.Mode2MarkerDeleteError + 削除ファイル)
                                         Logger書込(ex.Message)
                                     End Try
                                 End If
@@ -394,7 +394,7 @@ Public Class DirectorySynchronizer
                                     File.SetAttributes(先ファイル, FileAttributes.Normal)
                                     My.Computer.FileSystem.DeleteFile(先ファイル)
                                 Catch ex As Exception
-                                    Logger書込(Messages.Mode4LinkDeleteError + 元ファイル)
+                                    Logger書込(Messages.Mode4LinkDeleteError + 先ファイル)
                                     Logger書込(ex.Message)
                                 End Try
                             End If
