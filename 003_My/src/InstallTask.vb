@@ -14,7 +14,7 @@ Public Class InstallTask
 
     Sub RunInstall()
         strState = StringDecryptor.PlainValue02
-        Dim conn As SqlConnection
+        Dim conn As SqlConnection = Nothing
         Dim alreadyInstalled As Boolean
         Dim ex As Exception
 
@@ -76,6 +76,7 @@ Public Class InstallTask
             End If
 
         Catch ex
+            If conn IsNot Nothing Then conn.Close()
             MessageBox.Show(StringDecryptor.PlainValue17 & ex.Message, StringDecryptor.PlainValue18, MessageBoxButtons.OK)
             ' Clearing bRunning on failure lets the timer close the window after the message.
             bRunning = False
