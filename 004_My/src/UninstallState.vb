@@ -11,6 +11,8 @@ Public Class UninstallState
 
         StatusText = "Checking registry settings"
 
+        Dim myConnection As SqlClient.SqlConnection = Nothing
+
         Try
 
             Dim SqlServer_name As String
@@ -22,7 +24,6 @@ Public Class UninstallState
             Progress = 1
 
             ' The following code creates an instance of the SqlConnection class.
-            Dim myConnection As SqlClient.SqlConnection
 
             myConnection = New SqlClient.SqlConnection(SqlServer_name)
 
@@ -68,7 +69,7 @@ Public Class UninstallState
 
             mySqlLogin_Kill.ExecuteNonQuery()
 
-            Dim mySqlUsers_Kill As New SqlClient.SqlCommand(strTransactSql, myConnection)
+            Dim mySqlUsers_Kill As New SqlClient.SqlCommand("IF DB_ID('TSIProgress') IS NOT NULL " & strTransactSql, myConnection)
 
             mySqlUsers_Kill.ExecuteNonQuery()
 
@@ -87,6 +88,7 @@ Public Class UninstallState
         Catch ex As Exception
 
             ' Steps already run stay done.
+            If myConnection IsNot Nothing Then myConnection.Dispose()
             MessageBox.Show("The new installer ran into an problem: " & ex.Message, "DB Decomission", MessageBoxButtons.OK)
 
             KeepOpen = False

@@ -367,6 +367,8 @@ Public Class Session
             SqliteConnection.ClearAllPools()
             File.Delete(f) : SetDone(0, 0, 0) : Return
         End If
+        m = Rx(st, "^ALTER\s+DATABASE\s+\[?(\w+)\]?")
+        If m.Success AndAlso Not File.Exists(DbFile(m.Groups(1).Value)) Then Throw New SqlError(5011, "Cannot alter database '" & m.Groups(1).Value & "': it does not exist.")
         If Rx(st, "^(ALTER\s+DATABASE|(CREATE|DROP|ALTER)\s+(LOGIN|USER|ROLE)|GRANT|DENY|REVOKE|PRINT|(EXEC(UTE)?\s+)?(\w+\.)*(sp_(addlogin|droplogin|grantdbaccess|revokedbaccess|addrolemember|droprolemember|adduser|dropuser|grantlogin|revokelogin|defaultdb|addsrvrolemember|dropsrvrolemember|changedbowner))\b)").Success Then SetDone(0, 0, 0) : Return
         m = Rx(st, "^DROP\s+PROC(EDURE)?\s+(IF\s+EXISTS\s+)?(\[?\w+\]?\.)?\[?(\w+)\]?")
         If m.Success Then
