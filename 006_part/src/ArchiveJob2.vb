@@ -87,7 +87,7 @@ Public Class ArchiveJob2
 
         'Step 3 Finalise job
         Me.CurrentStep = StringConstants.StepWriteSummary
-        ' WriteErrData closes the log writer.
+        ' WriteErrData flushes the log writer; it is closed after the post-run tasks.
         WriteErrData()
         Me.CurrentStep = StringConstants.StepSendNotification
         SendNotification()
@@ -95,6 +95,7 @@ Public Class ArchiveJob2
         'Step 4 Post-job DTS
         Me.CurrentStep = StringConstants.StepPostRunTasks
         RunPostRunDTSPackages()
+        LogWriter.Close()
         ' IsActive becomes False only when every earlier step finished without an unhandled
         ' exception.
         Me.IsActive = False
@@ -242,7 +243,7 @@ Public Class ArchiveJob2
         LogWriter.WriteLine(StringConstants.LogStartDateTime & System.DateTime.Now.ToString & StringConstants.LogStartDateTimeEnd)
         LogWriter.WriteLine(StringConstants.LogVerbose & Me.VerboseLogging.ToString & StringConstants.LogVerboseEnd)
         LogWriter.Close()
-        ' The writer stays open until WriteErrData closes it.
+        ' The writer stays open until the post-run tasks have run.
         LogWriter = New IO.StreamWriter(Me.LogFilePath, True) 'This streamwriter object is kept open as the log file gets populated
 
     End Sub
@@ -272,7 +273,7 @@ Public Class ArchiveJob2
         LogWriter.WriteLine(StringConstants.StaNumFilesSucc & Me.FilesMatched & StringConstants.StaNumFilesSuccEnd)
         LogWriter.WriteLine(StringConstants.StaSizeOfFilesSucc & Me.BytesMatched & StringConstants.StaSizeOfFilesSuccEnd)
         LogWriter.WriteLine(StringConstants.StaErrors & Me.ErrorCount & StringConstants.StaErrorsEnd)
-        LogWriter.Close()
+        LogWriter.Flush()
 
     End Sub
 
@@ -332,28 +333,28 @@ Public Class ArchiveJob2
         'Step 1: Turn off file attributes for Archive, Compressed, Encrypted, Hidden, NotIndexed, ReadOnly
         File.SetAttributes(DestinationFile.FullName, FileAttributes.Normal)
 
-        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Archive) = True) Then
-            File.SetAttributes(DestinationFile.FullName, FileAttributes.Archive)
+        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Archive) = FileAttributes.Archive) Then
+            File.SetAttributes(DestinationFile.FullName, (File.GetAttributes(DestinationFile.FullName) And Not FileAttributes.Normal) Or FileAttributes.Archive)
         End If
 
-        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Compressed) = True) Then
-            File.SetAttributes(DestinationFile.FullName, FileAttributes.Compressed)
+        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Compressed) = FileAttributes.Compressed) Then
+            File.SetAttributes(DestinationFile.FullName, (File.GetAttributes(DestinationFile.FullName) And Not FileAttributes.Normal) Or FileAttributes.Compressed)
         End If
 
-        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Encrypted) = True) Then
-            File.SetAttributes(DestinationFile.FullName, FileAttributes.Encrypted)
+        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Encrypted) = FileAttributes.Encrypted) Then
+            File.SetAttributes(DestinationFile.FullName, (File.GetAttributes(DestinationFile.FullName) And Not FileAttributes.Normal) Or FileAttributes.Encrypted)
         End If
 
-        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Hidden) = True) Then
-            File.SetAttributes(DestinationFile.FullName, FileAttributes.Hidden)
+        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.Hidden) = FileAttributes.Hidden) Then
+            File.SetAttributes(DestinationFile.FullName, (File.GetAttributes(DestinationFile.FullName) And Not FileAttributes.Normal) Or FileAttributes.Hidden)
         End If
 
-        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.NotContentIndexed) = True) Then
-            File.SetAttributes(DestinationFile.FullName, FileAttributes.NotContentIndexed)
+        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.NotContentIndexed) = FileAttributes.NotContentIndexed) Then
+            File.SetAttributes(DestinationFile.FullName, (File.GetAttributes(DestinationFile.FullName) And Not FileAttributes.Normal) Or FileAttributes.NotContentIndexed)
         End If
 
-        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.ReadOnly) = True) Then
-            File.SetAttributes(DestinationFile.FullName, FileAttributes.ReadOnly)
+        If ((File.GetAttributes(SourceFile.FullName) And FileAttributes.ReadOnly) = FileAttributes.ReadOnly) Then
+            File.SetAttributes(DestinationFile.FullName, (File.GetAttributes(DestinationFile.FullName) And Not FileAttributes.Normal) Or FileAttributes.ReadOnly)
         End If
 
     End Sub
