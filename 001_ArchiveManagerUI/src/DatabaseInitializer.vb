@@ -27,6 +27,8 @@ Public Class DatabaseInitializer
             result = Nothing
         Catch ex As Exception
             result = ex
+        Finally
+            connection.Dispose()
         End Try
         If result Is Nothing Then
             Data.ExclusionsAdapter.Fill(Data.JobsDataSet.EXCLUSIONS)

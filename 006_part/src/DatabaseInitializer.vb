@@ -24,6 +24,8 @@ Public Class DatabaseInitializer
             InitializeDatabase = Nothing
         Catch e As Exception
             InitializeDatabase = e
+        Finally
+            connection.Dispose()
         End Try
 
         If InitializeDatabase Is Nothing Then
