@@ -31,6 +31,7 @@ Public Class FileMoveJob
         Status = Messages.StatusRunning
 
         OpenLog()
+        Try
         Dim index As Integer = 0
         Dim newPaths As String = ""
         While index < SourcePaths.Length
@@ -81,7 +82,9 @@ Public Class FileMoveJob
             MessageBox.Show(Messages.SuccessWithErrorsMessage, Messages.SuccessWithErrorsTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
-        CloseLog()
+        Finally
+            CloseLog()
+        End Try
         Status = Messages.StatusDone
         CurrentPath = Messages.CurrentPathDone
 
@@ -173,9 +176,11 @@ Public Class FileMoveJob
     End Sub
     Private Sub CreateLink(ByVal linkPath As String, ByVal targetPath As String)
 
-        ' dwFlags 0 makes a file link, not a directory link. A False return is not checked, so it
-        ' adds no error.
-        CreateSymbolicLink(linkPath, targetPath, 0)
+        ' dwFlags 0 makes a file link, not a directory link. A False return throws, so the caller
+        ' counts an error.
+        If Not CreateSymbolicLink(linkPath, targetPath, 0) Then
+            Throw New System.ComponentModel.Win32Exception(System.Runtime.InteropServices.Marshal.GetLastWin32Error())
+        End If
 
     End Sub
     ''' <summary>
@@ -201,6 +206,10 @@ Public Class FileMoveJob
         Catch ex As System.IO.PathTooLongException
             filesFound = False
             errorCount += 1
+            WriteLog(ex.Message)
+            If errorCount >= MaxErrors Then
+                continueJob = False
+            End If
         Catch ex As Exception
             filesFound = False
             errorCount += 1
@@ -360,6 +369,10 @@ Public Class FileMoveJob
         Catch ex As System.IO.PathTooLongException
             foldersFound = False
             errorCount += 1
+            WriteLog(ex.Message)
+            If errorCount >= MaxErrors Then
+                continueJob = False
+            End If
         Catch ex As Exception
             foldersFound = False
             errorCount += 1
