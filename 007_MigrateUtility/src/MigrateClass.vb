@@ -73,6 +73,7 @@ Public Class MigrateClass
         logfile = instloc & "\Migratelog.html"
         status = resmgr.GetString("String9")
         startlog()
+        Try
         Dim i As Integer = 0
         Dim dnewA1 As String = ""
         While (i < archivefolders.Length)
@@ -108,7 +109,9 @@ Public Class MigrateClass
         ElseIf (run.Equals(True) And errorcount > 0) Then
             MessageBox.Show(resmgr.GetString("String18"), resmgr.GetString("String19"), MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
+        Finally
         endlog()
+        End Try
         status = resmgr.GetString("String20")
         currentitem = resmgr.GetString("String21")
         ' After a finished run, the user can only return, not close.
@@ -201,6 +204,7 @@ Public Class MigrateClass
         ' Shell.Application is created by ProgID and used late-bound.
         Dim shellAppType As Type = Type.GetTypeFromProgID("Shell.Application")
         Dim shellObj As Object = Activator.CreateInstance(shellAppType)
+        If Not File.Exists(shortcut) Then File.WriteAllBytes(shortcut, New Byte() {})
         shortcutFile = shellObj.NameSpace(WIN32IO.Path.GetDirectoryName(shortcut))
         FileItem = shortcutFile.Items().Item(WIN32IO.Path.GetFileName(shortcut))
         sh = FileItem.GetLink
@@ -272,7 +276,9 @@ Public Class MigrateClass
     End Function
     Private Sub create_symboliclink(ByVal shortcut As String, ByVal target As String)
         ' Flag 0 makes a file link rather than a directory link.
-        CreateSymbolicLink(shortcut, target, 0)
+        If Not CreateSymbolicLink(shortcut, target, 0) Then
+            Throw New System.ComponentModel.Win32Exception(System.Runtime.InteropServices.Marshal.GetLastWin32Error())
+        End If
     End Sub
     ''' <summary>
     ''' Migrates one archive folder recursively. It handles this folder's files according to
