@@ -13,8 +13,8 @@ Public Class ArchiveBrowserForm
 
     Private Sub ArchiveBrowserForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Text = Me.Text + " " + NamePrefix
-		' Default_Archive_Directory is used when the value is missing from the key.
-		D = My.Computer.Registry.GetValue(RGBDAKey, RGBDAKeyDirectory, Default_Archive_Directory)
+		' Default_Archive_Directory is used when the value or the key itself is missing.
+		D = If(My.Computer.Registry.GetValue(RGBDAKey, RGBDAKeyDirectory, Default_Archive_Directory), Default_Archive_Directory)
 
 
         Dim files As ReadOnlyCollection(Of String)

@@ -5,7 +5,7 @@ Public Class JobExtensionForm
     Private Sub JobExtensionForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Text = Text & Decryptor.rx & Owner
 
-        Dim connectionString As String = My.Computer.Registry.GetValue(Decryptor.rz, Decryptor.ᠾᙂ, Decryptor.sc)
+        Dim connectionString As String = If(My.Computer.Registry.GetValue(Decryptor.rz, Decryptor.ᠾᙂ, Decryptor.sc), Decryptor.sc)
 
         ' The connection must be set before Fill.
         JobExtInstTableAdapter.Connection.ConnectionString = connectionString

@@ -19,9 +19,8 @@ Public Class JobManagerForm
 
     Private Sub JobManagerForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Control.CheckForIllegalCrossThreadCalls = False
-        ' Registry.GetValue returns the default when the value is missing, but returns Nothing
-        ' when the key itself does not exist.
-        Dim database_file As String = My.Computer.Registry.GetValue(CW_Var.reg_soft_root, CW_Var.reg_database_path, CW_Var.reg_database_path_default)
+        ' The default is used when the value or the key itself is missing.
+        Dim database_file As String = If(My.Computer.Registry.GetValue(CW_Var.reg_soft_root, CW_Var.reg_database_path, CW_Var.reg_database_path_default), CW_Var.reg_database_path_default)
         ' Every adapter must get the connection string before InitializeDatabase runs and before
         ' the first timer Fill.
         Me.ExclusionsAdapter.Connection.ConnectionString = database_file

@@ -201,11 +201,11 @@ Partial Public Class ArchiveManagerService
     ''' </summary>
     Protected Overrides Sub OnStart(ByVal args() As String)
         Dim DBResult As Exception
-        RootPath = CStr(My.Computer.Registry.GetValue(StringConstants.RootPathKey, StringConstants.RootPathValue, StringConstants.RootPathDefault))
+        RootPath = CStr(If(My.Computer.Registry.GetValue(StringConstants.RootPathKey, StringConstants.RootPathValue, StringConstants.RootPathDefault), StringConstants.RootPathDefault))
         If My.Computer.FileSystem.DirectoryExists(RootPath & StringConstants.LogFolderCheck) = False Then
             My.Computer.FileSystem.CreateDirectory(RootPath & StringConstants.LogFolderCreate)
         End If
-        DataBaseFile = CStr(My.Computer.Registry.GetValue(StringConstants.DatabaseKey, StringConstants.DatabaseValue, StringConstants.DatabaseDefault))
+        DataBaseFile = CStr(If(My.Computer.Registry.GetValue(StringConstants.DatabaseKey, StringConstants.DatabaseValue, StringConstants.DatabaseDefault), StringConstants.DatabaseDefault))
         ' Every adapter must use the registry connection string before the first Fill in
         ' OnTimedEvent.
         ExclusionsAdapter.Connection.ConnectionString = DataBaseFile

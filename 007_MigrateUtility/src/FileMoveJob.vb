@@ -25,7 +25,7 @@ Public Class FileMoveJob
 
     Public Sub Run()
 
-        InstallPath = My.Computer.Registry.GetValue(Messages.InstallRegistryKey, Messages.InstallRegistryValue, Messages.InstallPathDefault)
+        InstallPath = If(My.Computer.Registry.GetValue(Messages.InstallRegistryKey, Messages.InstallRegistryValue, Messages.InstallPathDefault), Messages.InstallPathDefault)
         LogPath = InstallPath & Messages.LogFileName
 
         Status = Messages.StatusRunning

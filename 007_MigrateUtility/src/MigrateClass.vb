@@ -69,7 +69,7 @@ Public Class MigrateClass
             resmgr = New ResourceManager("DBInstall.Resource_en-GB", GetExecutingAssembly())
         End If
         ''................... End of dll Selection.
-        instloc = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "INSTLOC", "C:\Program Files\LansaVik\Archive Manager v3")
+        instloc = If(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "INSTLOC", "C:\Program Files\LansaVik\Archive Manager v3"), "C:\Program Files\LansaVik\Archive Manager v3")
         logfile = instloc & "\Migratelog.html"
         status = resmgr.GetString("String9")
         startlog()

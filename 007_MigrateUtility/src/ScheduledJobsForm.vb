@@ -14,9 +14,8 @@ Public Class ScheduledJobsForm
         Dim connectionString As String                                                'Connection String
         Control.CheckForIllegalCrossThreadCalls = False
 
-        ' GetValue returns Messages.k when the value is missing, and Nothing when the key itself
-        ' is absent.
-        connectionString = My.Computer.Registry.GetValue(Messages.ᝎ, Messages.i, Messages.k)
+        ' Messages.k is used when the value or the key itself is missing.
+        connectionString = If(My.Computer.Registry.GetValue(Messages.ᝎ, Messages.i, Messages.k), Messages.k)
         Me.JobsTableAdapter.Connection.ConnectionString = connectionString
         Me.JobsTableAdapter.Fill(Me.JobsDataSet.JOBS_SCHEDULED)
 
