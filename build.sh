@@ -4,8 +4,8 @@
 set -e
 cd "$(dirname "$0")"
 for p in stubs/SqlServerStandIn \
-         002_ReturnUtility/src 004_My/src \
-         005_AMReportingAMDBv3ReportingDataSe/src 007_MigrateUtility/src \
+         ReturnUtility Uninstaller \
+         AMReporting MigrateUtility \
          tests/ArchiveTests; do
   dotnet build "$p" -nologo -v q
 done

@@ -6,10 +6,11 @@
 -- Type notes: identity keys are INTEGER PRIMARY KEY AUTOINCREMENT. NVARCHAR(4000) stands for the
 -- unlimited (MAX) text of the DataSets. Text columns are COLLATE NOCASE, as the default collation
 -- of SQL Server compares case-insensitively. The code calls no stored procedures and needs no seed
--- rows: the SETTINGS rows it needs are added by DatabaseInitializer (001, 006).
+-- rows: the SETTINGS rows it needs are added by DatabaseInitializer (ArchiveManagerUI, ArchiveManagerService).
 
--- Job definitions and schedules: 001 ScheduledJobsAdapter, 006 JobsScheduledAdapter,
--- 007 JobsTableAdapter. The 002 DataSet holds the same columns less Control_ArchiveAllFiles.
+-- Job definitions and schedules: ArchiveManagerUI ScheduledJobsAdapter, ArchiveManagerService
+-- JobsScheduledAdapter, MigrateUtility JobsTableAdapter. The ReturnUtility DataSet holds the same
+-- columns less Control_ArchiveAllFiles.
 CREATE TABLE IF NOT EXISTS JOBS_SCHEDULED (
     Job_Name NVARCHAR(100) COLLATE NOCASE NOT NULL PRIMARY KEY,
     Job_Sources NVARCHAR(4000) COLLATE NOCASE NOT NULL,
@@ -102,7 +103,7 @@ CREATE TABLE IF NOT EXISTS SETTINGS (
     _timevalue DATETIME NULL
 );
 
--- Archived files (005 reporting _FILESTableAdapter). Text lengths are not given by the code.
+-- Archived files (AMReporting _FILESTableAdapter). Text lengths are not given by the code.
 CREATE TABLE IF NOT EXISTS _FILES (
     _ID INTEGER PRIMARY KEY AUTOINCREMENT,
     _JOBID BIGINT NOT NULL,
