@@ -21,26 +21,23 @@ Friend Module Messages
     Public Const LogEndSuffix As String = "<br>"
 
     ' JOBS_SCHEDULED columns.
-    Public Const p As String = "Job_Name"
+    Public Const JobNameColumn As String = "Job_Name"
     Public Const TargetPathsColumn As String = "Job_Sources"
     Public Const SourcePathsColumn As String = "Job_Destinations"
     Public Const ReplaceTextColumn As String = "Job_ArchiveLocation"
-    Public Const ᝀ As String = ReplaceTextColumn
     Public Const ActionColumn As String = "Control_MigrateType"
     Public Const BackupFolderColumn As String = "Control_Archivetext"
-    Public Const m As String = "Control_Job_Type"
+    Public Const JobTypeColumn As String = "Control_Job_Type"
 
-    ' Registry value holding the connection string; k is used when the value is missing.
-    Public Const ᝎ As String = InstallRegistryKey
-    Public Const i As String = "ConnectionString"
-    Public ReadOnly Property k As String
+    ' Registry value holding the connection string; DefaultConnectionString is used when the value is missing.
+    Public Const ConnectionStringValue As String = "ConnectionString"
+    Public ReadOnly Property DefaultConnectionString As String
         Get
             Return My.Settings.AMDBv3ConnectionString
         End Get
     End Property
-    Public Const t As String = "\\"
-    Public Const x As String = "Migrate Utility"
-    Public Const ᝠ As String = StatusRunning
+    Public Const UncPrefix As String = "\\"
+    Public Const AppTitle As String = "Migrate Utility"
 
     Public Const TooManyErrorsMessage As String = "The migration stopped: too many errors. See the log file."
     Public Const TooManyErrorsTitle As String = "Migration stopped"

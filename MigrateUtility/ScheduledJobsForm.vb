@@ -14,8 +14,8 @@ Public Class ScheduledJobsForm
         Dim connectionString As String                                                'Connection String
         Control.CheckForIllegalCrossThreadCalls = False
 
-        ' Messages.k is used when the value or the key itself is missing.
-        connectionString = If(My.Computer.Registry.GetValue(Messages.ᝎ, Messages.i, Messages.k), Messages.k)
+        ' Messages.DefaultConnectionString is used when the value or the key itself is missing.
+        connectionString = If(My.Computer.Registry.GetValue(Messages.InstallRegistryKey, Messages.ConnectionStringValue, Messages.DefaultConnectionString), Messages.DefaultConnectionString)
         Me.JobsTableAdapter.Connection.ConnectionString = connectionString
         Me.JobsTableAdapter.Fill(Me.JobsDataSet.JOBS_SCHEDULED)
 
@@ -23,9 +23,9 @@ Public Class ScheduledJobsForm
         For Each row As Data.DataRow In Me.JobsDataSet.JOBS_SCHEDULED.Rows             'For each record in the data table
             ' Object.Equals needs a boxed Integer 0 here, so a zero stored as another numeric type
             ' or as DBNull will not match.
-            If row.Item(Messages.m).Equals(0) Then
+            If row.Item(Messages.JobTypeColumn).Equals(0) Then
 
-                JobList.Items.Add(row.Item(Messages.p))                                 'Add it to the Listbox
+                JobList.Items.Add(row.Item(Messages.JobNameColumn))                                 'Add it to the Listbox
             End If
         Next
 
@@ -45,17 +45,17 @@ Public Class ScheduledJobsForm
 
             If Not row Is Nothing Then                                                                  'If found, else new task
 
-                If PathTextBox.Text.Equals("") Then FolderDialog.SelectedPath = System.Convert.ToString(row(Messages.ᝀ)) Else FolderDialog.SelectedPath = PathTextBox.Text  'If there is currently a path selected, use that, else use what is in the DB
+                If PathTextBox.Text.Equals("") Then FolderDialog.SelectedPath = System.Convert.ToString(row(Messages.ReplaceTextColumn)) Else FolderDialog.SelectedPath = PathTextBox.Text  'If there is currently a path selected, use that, else use what is in the DB
 
                 If FolderDialog.ShowDialog = Windows.Forms.DialogResult.OK AndAlso FolderDialog.SelectedPath IsNot Nothing Then 'Did they hit OK (and not cancel)?
 
-                    ' The folder must exist and its path must start with Messages.t.
-                    If My.Computer.FileSystem.DirectoryExists(FolderDialog.SelectedPath) And FolderDialog.SelectedPath.IndexOf(Messages.t).Equals(0) Then  'Is eveything OK?
+                    ' The folder must exist and its path must start with Messages.UncPrefix.
+                    If My.Computer.FileSystem.DirectoryExists(FolderDialog.SelectedPath) And FolderDialog.SelectedPath.IndexOf(Messages.UncPrefix).Equals(0) Then  'Is eveything OK?
 
                         PathTextBox.Text = FolderDialog.SelectedPath                                    'Yes - then write it to the text field
 
                     Else
-                        MessageBox.Show("ERROR: DIRECTORY NOT FOUND OR NOT A UNC PATH", Messages.x, MessageBoxButtons.OK, MessageBoxIcon.Exclamation) 'No - then error
+                        MessageBox.Show("ERROR: DIRECTORY NOT FOUND OR NOT A UNC PATH", Messages.AppTitle, MessageBoxButtons.OK, MessageBoxIcon.Exclamation) 'No - then error
 
                     End If
                 End If
@@ -69,8 +69,8 @@ Public Class ScheduledJobsForm
         StatusValue.Text = Status.Status                                                        'Display the screen data
         MessageValue.Text = Status.CurrentPath
 
-        ' Any status other than Messages.ᝠ unlocks the controls, including an empty one.
-        If Status.Status = Messages.ᝠ Then                                                     'Check the status
+        ' Any status other than Messages.StatusRunning unlocks the controls, including an empty one.
+        If Status.Status = Messages.StatusRunning Then                                                     'Check the status
             SelectPathButton.Enabled = False                                                    'If the selected job is being imported then disable modifications
             CloseButton.Enabled = False
             BrowseButton.Enabled = False
