@@ -49,21 +49,24 @@ Public Class ExtensionsForm
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         ' The deletions are sent and accepted before new rows are added, so the stored table ends
         ' up holding only the current list.
-        For Each r2 As DataRow In Data.JobsDataSet.EXTENSIONS.Rows
-            r2.Delete()
-            r2.EndEdit()
-        Next
-        Data.ExtensionsAdapter.Update(Data.JobsDataSet.EXTENSIONS)
-        Data.JobsDataSet.EXTENSIONS.AcceptChanges()
-        For ii As Integer = 0 To ExtensionsList.Items.Count - 1 Step 1
-            Dim newEXTRow As DataRow = Data.JobsDataSet.EXTENSIONS.NewRow
-            newEXTRow.Item("extension") = ExtensionsList.Items.Item(ii).ToString
-            newEXTRow.Item("enabled") = ExtensionsList.GetItemChecked(ii)
-            Data.JobsDataSet.EXTENSIONS.Rows.Add(newEXTRow)
-            newEXTRow.EndEdit()
-        Next
-        Data.ExtensionsAdapter.Update(Data.JobsDataSet.EXTENSIONS)
-        Data.JobsDataSet.EXTENSIONS.AcceptChanges()
+        Using scope As New Transactions.TransactionScope
+            For Each r2 As DataRow In Data.JobsDataSet.EXTENSIONS.Rows
+                r2.Delete()
+                r2.EndEdit()
+            Next
+            Data.ExtensionsAdapter.Update(Data.JobsDataSet.EXTENSIONS)
+            Data.JobsDataSet.EXTENSIONS.AcceptChanges()
+            For ii As Integer = 0 To ExtensionsList.Items.Count - 1 Step 1
+                Dim newEXTRow As DataRow = Data.JobsDataSet.EXTENSIONS.NewRow
+                newEXTRow.Item("extension") = ExtensionsList.Items.Item(ii).ToString
+                newEXTRow.Item("enabled") = ExtensionsList.GetItemChecked(ii)
+                Data.JobsDataSet.EXTENSIONS.Rows.Add(newEXTRow)
+                newEXTRow.EndEdit()
+            Next
+            Data.ExtensionsAdapter.Update(Data.JobsDataSet.EXTENSIONS)
+            Data.JobsDataSet.EXTENSIONS.AcceptChanges()
+            scope.Complete()
+        End Using
         MessageBox.Show(Archive_Manager.MSG_SETT_SAVED, Archive_Manager.MSGBOX_TITLE, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Close()
 

@@ -57,32 +57,35 @@ Public Class JobExtensionForm
     Private Sub SaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         ' Delete only marks rows loaded by Fill, so the Rows collection is not altered while it is
         ' enumerated, and other owners' rows stay untouched.
-        For Each row As DataRow In AmdbDataSet.JOBEXTINST.Rows()
-            If row(Decryptor.ᠢᙂ).Equals(Owner) Then
-                row.Delete()
-            End If
-        Next
+        Using scope As New Transactions.TransactionScope
+            For Each row As DataRow In AmdbDataSet.JOBEXTINST.Rows()
+                If row(Decryptor.ᠢᙂ).Equals(Owner) Then
+                    row.Delete()
+                End If
+            Next
 
-        ' Deletions are written before the inserts, so the stored list is replaced rather than
-        ' merged; if the second Update fails, this owner is left with no rows.
-        JobExtInstTableAdapter.Update(AmdbDataSet.JOBEXTINST)
-        AmdbDataSet.JOBEXTINST.AcceptChanges()
+            ' Deletions are written before the inserts, so the stored list is replaced rather than
+            ' merged; if the second Update fails, the transaction keeps this owner's stored rows.
+            JobExtInstTableAdapter.Update(AmdbDataSet.JOBEXTINST)
+            AmdbDataSet.JOBEXTINST.AcceptChanges()
 
-        Dim i As Integer
+            Dim i As Integer
 
-        For i = 0 To ExtensionList.Items.Count - 1
-            Dim row As DataRow = AmdbDataSet.JOBEXTINST.NewRow()
+            For i = 0 To ExtensionList.Items.Count - 1
+                Dim row As DataRow = AmdbDataSet.JOBEXTINST.NewRow()
 
-            row(Decryptor.ᠤᙂ) = Owner
-            row(Decryptor.ᠦᙂ) = ExtensionList.Items(i).ToString
-            row(Decryptor.ᠨᙂ) = ExtensionList.GetItemCheckState(i)
+                row(Decryptor.ᠤᙂ) = Owner
+                row(Decryptor.ᠦᙂ) = ExtensionList.Items(i).ToString
+                row(Decryptor.ᠨᙂ) = ExtensionList.GetItemCheckState(i)
 
-            AmdbDataSet.JOBEXTINST.Rows.Add(row)
-            row.EndEdit()
-        Next
+                AmdbDataSet.JOBEXTINST.Rows.Add(row)
+                row.EndEdit()
+            Next
 
-        JobExtInstTableAdapter.Update(AmdbDataSet.JOBEXTINST)
-        AmdbDataSet.JOBEXTINST.AcceptChanges()
+            JobExtInstTableAdapter.Update(AmdbDataSet.JOBEXTINST)
+            AmdbDataSet.JOBEXTINST.AcceptChanges()
+            scope.Complete()
+        End Using
 
         MessageBox.Show(Decryptor.ᠪᙂ, Decryptor.ᠬᙂ, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Close()

@@ -87,49 +87,52 @@ Public Class JobTaskForm
 
     ''' <summary>
     ''' Save replaces both stored tables with the grid contents, deleting every stored row before
-    ''' inserting the grid rows. If an Update throws partway, the deletes already written stay
-    ''' written.
+    ''' inserting the grid rows. All four Updates run in one transaction, so if one throws, the
+    ''' stored rows stay as they were.
     ''' </summary>
     Private Sub SaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Dim taskRow As DataRow
         Dim preGridRow As DataGridViewRow
         Dim postGridRow As DataGridViewRow
-        ' Rows loaded by Fill are only marked Deleted here and stay in Rows until AcceptChanges,
-        ' so the loop can keep enumerating.
-        For Each taskRow In Data.JobsDataSet.TASKS_PREJOB.Rows
-            taskRow.Delete()
-            taskRow.EndEdit()
-        Next
-        Data.PreJobTasksAdapter.Update(Data.JobsDataSet.TASKS_PREJOB)
-        ' AcceptChanges after Update drops the deleted rows, so the table holds only the rows
-        ' added next.
-        Data.JobsDataSet.TASKS_PREJOB.AcceptChanges()
-        For Each taskRow In Data.JobsDataSet.TASKS_POSTJOB.Rows
-            taskRow.Delete()
-            taskRow.EndEdit()
-        Next
-        Data.PostJobTasksAdapter.Update(Data.JobsDataSet.TASKS_POSTJOB)
-        Data.JobsDataSet.TASKS_POSTJOB.AcceptChanges()
-        For Each preGridRow In Me.PreJobGrid.Rows
-            taskRow = Data.JobsDataSet.TASKS_PREJOB.NewRow
-            taskRow(Decryptor.PreJobSaveField1) = preGridRow.Cells(Decryptor.PreJobSaveCell1).Value
-            taskRow(Decryptor.PreJobSaveField2) = preGridRow.Cells(Decryptor.PreJobSaveCell2).Value
-            taskRow(Decryptor.PreJobSaveField3) = preGridRow.Cells(Decryptor.PreJobSaveCell3).Value
-            taskRow.EndEdit()
-            Data.JobsDataSet.TASKS_PREJOB.Rows.Add(taskRow)
-        Next
-        Data.PreJobTasksAdapter.Update(Data.JobsDataSet.TASKS_PREJOB)
-        Data.JobsDataSet.TASKS_PREJOB.AcceptChanges()
-        For Each postGridRow In Me.PostJobGrid.Rows
-            taskRow = Data.JobsDataSet.TASKS_POSTJOB.NewRow
-            taskRow(Decryptor.PostJobSaveField1) = postGridRow.Cells(Decryptor.PostJobSaveCell1).Value
-            taskRow(Decryptor.PostJobSaveField2) = postGridRow.Cells(Decryptor.PostJobSaveCell2).Value
-            taskRow(Decryptor.PostJobSaveField3) = postGridRow.Cells(Decryptor.PostJobSaveCell3).Value
-            taskRow.EndEdit()
-            Data.JobsDataSet.TASKS_POSTJOB.Rows.Add(taskRow)
-        Next
-        Data.PostJobTasksAdapter.Update(Data.JobsDataSet.TASKS_POSTJOB)
-        Data.JobsDataSet.TASKS_POSTJOB.AcceptChanges()
+        Using scope As New Transactions.TransactionScope
+            ' Rows loaded by Fill are only marked Deleted here and stay in Rows until AcceptChanges,
+            ' so the loop can keep enumerating.
+            For Each taskRow In Data.JobsDataSet.TASKS_PREJOB.Rows
+                taskRow.Delete()
+                taskRow.EndEdit()
+            Next
+            Data.PreJobTasksAdapter.Update(Data.JobsDataSet.TASKS_PREJOB)
+            ' AcceptChanges after Update drops the deleted rows, so the table holds only the rows
+            ' added next.
+            Data.JobsDataSet.TASKS_PREJOB.AcceptChanges()
+            For Each taskRow In Data.JobsDataSet.TASKS_POSTJOB.Rows
+                taskRow.Delete()
+                taskRow.EndEdit()
+            Next
+            Data.PostJobTasksAdapter.Update(Data.JobsDataSet.TASKS_POSTJOB)
+            Data.JobsDataSet.TASKS_POSTJOB.AcceptChanges()
+            For Each preGridRow In Me.PreJobGrid.Rows
+                taskRow = Data.JobsDataSet.TASKS_PREJOB.NewRow
+                taskRow(Decryptor.PreJobSaveField1) = preGridRow.Cells(Decryptor.PreJobSaveCell1).Value
+                taskRow(Decryptor.PreJobSaveField2) = preGridRow.Cells(Decryptor.PreJobSaveCell2).Value
+                taskRow(Decryptor.PreJobSaveField3) = preGridRow.Cells(Decryptor.PreJobSaveCell3).Value
+                taskRow.EndEdit()
+                Data.JobsDataSet.TASKS_PREJOB.Rows.Add(taskRow)
+            Next
+            Data.PreJobTasksAdapter.Update(Data.JobsDataSet.TASKS_PREJOB)
+            Data.JobsDataSet.TASKS_PREJOB.AcceptChanges()
+            For Each postGridRow In Me.PostJobGrid.Rows
+                taskRow = Data.JobsDataSet.TASKS_POSTJOB.NewRow
+                taskRow(Decryptor.PostJobSaveField1) = postGridRow.Cells(Decryptor.PostJobSaveCell1).Value
+                taskRow(Decryptor.PostJobSaveField2) = postGridRow.Cells(Decryptor.PostJobSaveCell2).Value
+                taskRow(Decryptor.PostJobSaveField3) = postGridRow.Cells(Decryptor.PostJobSaveCell3).Value
+                taskRow.EndEdit()
+                Data.JobsDataSet.TASKS_POSTJOB.Rows.Add(taskRow)
+            Next
+            Data.PostJobTasksAdapter.Update(Data.JobsDataSet.TASKS_POSTJOB)
+            Data.JobsDataSet.TASKS_POSTJOB.AcceptChanges()
+            scope.Complete()
+        End Using
         MessageBox.Show(Decryptor.SavedMessage, Decryptor.SavedCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Close()
     End Sub
